@@ -1,0 +1,4 @@
+Partial Class Calc
+    Inherits System.Windows.Forms.Form
+
+End Class
