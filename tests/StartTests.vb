@@ -14,6 +14,8 @@ Public Class StartTests
 
     <Fact>
     Sub MainWindowOpens()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:1")
+        Global.tankcalc.My.MyProject.Forms.Calc = Nothing
         Dim Main As tankcalc.Calc = New Start().MainWindow()
         Main.Show()
         Assert.Equal("Калькулятор танков", Main.Text)
