@@ -11,7 +11,9 @@ Module functions
         ' prompt.
         If Not LatestVersion = "404" And Version.TryParse(LatestVersion, Latest) AndAlso Latest > New Version(Application.ProductVersion) Then
             If MessageBox.Show("Обнаружена новая версия: " & LatestVersion & vbCrLf & "Ваша версия: " & Application.ProductVersion & ". Хотите обновить программу (рекомендуется)", "Ахтунг!", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
-                System.Diagnostics.Process.Start("http://site.example/?page_id=302")
+                ' Mono's shell execute of a URL fails even with xdg-open installed, so the desktop's URL
+                ' opener is started by name.
+                System.Diagnostics.Process.Start("xdg-open", "http://site.example/?page_id=302")
             End If
         End If
     End Function
