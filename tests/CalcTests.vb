@@ -5,11 +5,10 @@ Imports System.IO
 ''' </summary>
 Public Class CalcTests
     ''' <summary>
-    ''' A new default Calc of this thread, shown. Its start-up update check goes to a closed port on
-    ''' this machine.
+    ''' A new default Calc of this thread, shown. Its start-up update check finds no newer version.
     ''' </summary>
     Private Function Main() As Calc
-        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:1")
+        Served.Latest(Application.ProductVersion)
         Global.tankcalc.My.MyProject.Forms.Calc = Nothing
         Dim Form As Calc = Global.tankcalc.My.MyProject.Forms.Calc
         Form.Show()
@@ -32,6 +31,18 @@ Public Class CalcTests
     Private Function Texts(ByVal List As ListBox) As String()
         Return List.Items.Cast(Of Object).Select(Function(t) t.ToString()).ToArray()
     End Function
+
+    <Fact>
+    Sub OpeningAsksTheUpdateServer()
+        Dim Out As IO.TextWriter = Console.Out, Log As New IO.StringWriter
+        Console.SetOut(Log)
+        Try
+            Main()
+        Finally
+            Console.SetOut(Out)
+        End Try
+        Assert.Contains("GET /wot/tankcal.latest 200 OK", Log.ToString())
+    End Sub
 
     <Fact>
     Sub TankButtonsAddToTheChosenTeam()

@@ -14,7 +14,7 @@ Public Class StartTests
 
     <Fact>
     Sub MainWindowOpens()
-        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:1")
+        Served.Latest(Application.ProductVersion)
         Global.tankcalc.My.MyProject.Forms.Calc = Nothing
         Dim Main As tankcalc.Calc = New Start().MainWindow()
         Main.Show()
