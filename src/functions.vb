@@ -218,6 +218,8 @@ Module functions
                     xmlTank = New classes.Tank
                     xmlTank.model = xmlTR.GetAttribute("model")
                     xmlTank.lvl = xmlTR.GetAttribute("level")
+                    ' GetSum adds the levels up as numbers, so a level that isn't one fails the read.
+                    If xmlTank.lvl IsNot Nothing And Not IsNumeric(xmlTank.lvl) Then Throw New InvalidCastException("Уровень не число: " & xmlTank.lvl)
                     If cTeam = 1 Then
                         Calc.lsTanks1.Items.Add(xmlTank)
                     ElseIf cTeam = 2 Then

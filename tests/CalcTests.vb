@@ -151,6 +151,26 @@ Public Class CalcTests
     End Sub
 
     <Fact>
+    Sub XmlWithALevelThatIsNoNumberFailsTheReadAfterTheTanksBeforeIt()
+        Dim Form As Calc = Main()
+        Dim Saved As String = Path.GetTempFileName()
+        File.WriteAllText(Saved, "<teamset><team number=""1""><tank model=""МС-1"" level=""1"" /><tank model=""Т-34"" level=""пять"" /></team></teamset>")
+        ' The error box is modal, so a timer of this thread closes it and keeps its caption.
+        Dim Shown As String = Nothing, Closer As New Timer With {.Interval = 100}
+        AddHandler Closer.Tick, Sub()
+                                    For Each Box As Form In Application.OpenForms
+                                        If TypeOf Box IsNot Calc Then Shown = Box.Text : Box.Close() : Exit For
+                                    Next
+                                End Sub
+        Closer.Start()
+        LoadXML(Saved)
+        Closer.Stop()
+        Assert.Equal("Ошибка", Shown)
+        Assert.Equal({"(1) МС-1"}, Texts(Form.lsTanks1))
+        Assert.Equal({"1", "1"}, {Form.lbSumm1.Text, Form.lbCount1.Text})
+    End Sub
+
+    <Fact>
     Sub ForumExportOpensTheTextWithBothTeamsAndCopiesIt()
         Dim Form As Calc = Main()
         Click(Form, "Т-34")
