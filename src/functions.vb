@@ -31,9 +31,10 @@ Module functions
         Catch Err
             Return "404"
         End Try
-        Dim Stream As New IO.StreamReader(Response.GetResponseStream())
-
-        Dim asd As String = Stream.ReadToEnd
+        Dim asd As String
+        Using Stream As New IO.StreamReader(Response.GetResponseStream())
+            asd = Stream.ReadToEnd
+        End Using
         If asd.IndexOf("Page Not Found") = -1 Then
             Return asd
         End If
@@ -198,9 +199,9 @@ Module functions
         Return xmlIS
     End Function
     Sub LoadXML(ByVal File As String)
-        Dim xmlTank As New classes.Tank, cTeam As Long = 0
+        Dim xmlTank As New classes.Tank, cTeam As Long = 0, xmlTR As XmlTextReader = Nothing
         Try
-            Dim xmlTR As New XmlTextReader(File)
+            xmlTR = New XmlTextReader(File)
             xmlTR.DtdProcessing = DtdProcessing.Prohibit
             xmlTR.WhitespaceHandling = WhitespaceHandling.None
 
@@ -230,6 +231,8 @@ Module functions
 
         Catch ex As Exception
             MsgBox("Ошибка чтения XML:" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Ошибка")
+        Finally
+            If xmlTR IsNot Nothing Then xmlTR.Close()
         End Try
         ' Runs after the catch too, so the labels match whatever was loaded; stored sum attributes
         ' are ignored.

@@ -23,8 +23,6 @@ Module Served
             Listener.Start()
             Call New Threading.Thread(Sub() UpdateServer.Serve(Listener, Root)) With {.IsBackground = True}.Start()
             WebRequest.DefaultWebProxy = New WebProxy("http://" & Listener.LocalEndpoint.ToString())
-            ' GetResponse leaves each response open, holding one of the proxy's connections.
-            ServicePointManager.DefaultConnectionLimit = 100
             Started = True
         End If
         Dim File As String = Path.Combine(Root, Name)
