@@ -1,5 +1,8 @@
-Partial Class Calc
+Imports System.ComponentModel
+
+Partial Public Class Calc
     Inherits System.Windows.Forms.Form
+#Region " Windows Form Designer generated code "
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1803,4 +1806,7 @@ Partial Class Calc
         Me.PerformLayout()
 
     End Sub
+
+#End Region
+
 End Class

@@ -1,9 +1,0 @@
-Imports System.ComponentModel
-
-Partial Public Class Calc
-    Inherits System.Windows.Forms.Form
-#Region " Windows Form Designer generated code "
-
-#End Region
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class Calc
-    Inherits System.Windows.Forms.Form
-
-End Class
