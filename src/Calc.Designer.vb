@@ -79,13 +79,13 @@ Partial Class Calc
     Friend WithEvents bt_Bison As System.Windows.Forms.Button
     Friend WithEvents bt_Hetzer As System.Windows.Forms.Button
     Friend WithEvents bt_PanzerJagerI As System.Windows.Forms.Button
-    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents bt_Marder As System.Windows.Forms.Button
     Friend WithEvents bt_VK1602Leopard As System.Windows.Forms.Button
     Friend WithEvents bt_JgTiger As System.Windows.Forms.Button
     Friend WithEvents bt_Ferdinand As System.Windows.Forms.Button
     Friend WithEvents bt_JgPanter As System.Windows.Forms.Button
     Friend WithEvents bt_JgPzIV As System.Windows.Forms.Button
-    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents bt_StuGIII As System.Windows.Forms.Button
     Friend WithEvents bt_PzVIBTigerII As System.Windows.Forms.Button
     Friend WithEvents bt_PzVITiger As System.Windows.Forms.Button
     Friend WithEvents bt_PzVPanther As System.Windows.Forms.Button

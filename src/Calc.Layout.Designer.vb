@@ -66,10 +66,10 @@ Partial Public Class Calc
         Me.bt_SturmpanzerII = New System.Windows.Forms.Button
         Me.bt_Grille = New System.Windows.Forms.Button
         Me.bt_Hummel = New System.Windows.Forms.Button
-        Me.Button11 = New System.Windows.Forms.Button
+        Me.bt_Marder = New System.Windows.Forms.Button
         Me.bt_PanzerJagerI = New System.Windows.Forms.Button
         Me.bt_Hetzer = New System.Windows.Forms.Button
-        Me.Button14 = New System.Windows.Forms.Button
+        Me.bt_StuGIII = New System.Windows.Forms.Button
         Me.bt_JgPzIV = New System.Windows.Forms.Button
         Me.bt_JgPanter = New System.Windows.Forms.Button
         Me.bt_Ferdinand = New System.Windows.Forms.Button
@@ -694,14 +694,14 @@ Partial Public Class Calc
         Me.bt_Hummel.Text = "Hummel"
         Me.bt_Hummel.UseVisualStyleBackColor = True
         '
-        'Button11
+        'bt_Marder
         '
-        Me.Button11.Location = New System.Drawing.Point(471, 21)
-        Me.Button11.Name = "Button11"
-        Me.Button11.Size = New System.Drawing.Size(67, 23)
-        Me.Button11.TabIndex = 21
-        Me.Button11.Text = "Marder"
-        Me.Button11.UseVisualStyleBackColor = True
+        Me.bt_Marder.Location = New System.Drawing.Point(471, 21)
+        Me.bt_Marder.Name = "bt_Marder"
+        Me.bt_Marder.Size = New System.Drawing.Size(67, 23)
+        Me.bt_Marder.TabIndex = 21
+        Me.bt_Marder.Text = "Marder"
+        Me.bt_Marder.UseVisualStyleBackColor = True
         '
         'bt_PanzerJagerI
         '
@@ -721,14 +721,14 @@ Partial Public Class Calc
         Me.bt_Hetzer.Text = "Hetzer"
         Me.bt_Hetzer.UseVisualStyleBackColor = True
         '
-        'Button14
+        'bt_StuGIII
         '
-        Me.Button14.Location = New System.Drawing.Point(471, 50)
-        Me.Button14.Name = "Button14"
-        Me.Button14.Size = New System.Drawing.Size(67, 23)
-        Me.Button14.TabIndex = 24
-        Me.Button14.Text = "StuG III"
-        Me.Button14.UseVisualStyleBackColor = True
+        Me.bt_StuGIII.Location = New System.Drawing.Point(471, 50)
+        Me.bt_StuGIII.Name = "bt_StuGIII"
+        Me.bt_StuGIII.Size = New System.Drawing.Size(67, 23)
+        Me.bt_StuGIII.TabIndex = 24
+        Me.bt_StuGIII.Text = "StuG III"
+        Me.bt_StuGIII.UseVisualStyleBackColor = True
         '
         'bt_JgPzIV
         '
@@ -1018,10 +1018,10 @@ Partial Public Class Calc
         Me.tbGermany.Controls.Add(Me.bt_Grille)
         Me.tbGermany.Controls.Add(Me.bt_JgPanter)
         Me.tbGermany.Controls.Add(Me.bt_Hummel)
-        Me.tbGermany.Controls.Add(Me.Button11)
+        Me.tbGermany.Controls.Add(Me.bt_Marder)
         Me.tbGermany.Controls.Add(Me.bt_JgPzIV)
         Me.tbGermany.Controls.Add(Me.bt_PanzerJagerI)
-        Me.tbGermany.Controls.Add(Me.Button14)
+        Me.tbGermany.Controls.Add(Me.bt_StuGIII)
         Me.tbGermany.Controls.Add(Me.bt_Hetzer)
         Me.tbGermany.Location = New System.Drawing.Point(4, 22)
         Me.tbGermany.Name = "tbGermany"
