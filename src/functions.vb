@@ -31,12 +31,12 @@ Module functions
         Catch Err
             Return "404"
         End Try
-        Dim asd As String
+        Dim Body As String
         Using Stream As New IO.StreamReader(Response.GetResponseStream())
-            asd = Stream.ReadToEnd
+            Body = Stream.ReadToEnd
         End Using
-        If asd.IndexOf("Page Not Found") = -1 Then
-            Return asd
+        If Body.IndexOf("Page Not Found") = -1 Then
+            Return Body
         End If
 
         Return Nothing
