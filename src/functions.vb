@@ -4,7 +4,7 @@ Module functions
     ''' Prompts only when the fetched text parses as a Version greater than this build's; the
     ''' comparison is numeric, so "1.10" counts as newer than "1.2".
     ''' </summary>
-    Function CheckUpdate() As Boolean
+    Sub CheckUpdate()
         Dim LatestVersion As String = GetResponse("http://files.example/wot/tankcal.latest")
         Dim Latest As Version = Nothing
         ' Failed requests arrive as "404" and missing pages as Nothing, and neither leads to a
@@ -16,7 +16,7 @@ Module functions
                 System.Diagnostics.Process.Start("xdg-open", "http://site.example/?page_id=302")
             End If
         End If
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Returns the body text, or the string "404" when the request throws, or Nothing when the body
