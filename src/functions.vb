@@ -25,10 +25,9 @@ Module functions
     Function GetResponse(ByVal URL As String) As String
         Dim Req As System.Net.WebRequest = System.Net.WebRequest.Create(URL)
         Dim Response As System.Net.WebResponse
-        Dim Err As Exception = Nothing
         Try
             Response = Req.GetResponse()
-        Catch Err
+        Catch
             Return "404"
         End Try
         Dim Body As String
@@ -48,14 +47,13 @@ Module functions
     Public Sub GetSum()
         Dim i As Long = 0
         Dim i2 As Long = 0
-        Dim CurTank As New classes.Tank
+        Dim CurTank As classes.Tank
         For i = 0 To Calc.lsTanks1.Items.Count - 1
             CurTank = Calc.lsTanks1.Items.Item(i)
             i2 = i2 + CurTank.lvl
         Next
         Calc.lbSumm1.Text = i2
         Calc.lbCount1.Text = Calc.lsTanks1.Items.Count
-        i = 0
         i2 = 0
         For i = 0 To Calc.lsTanks2.Items.Count - 1
             CurTank = Calc.lsTanks2.Items.Item(i)
@@ -109,7 +107,7 @@ Module functions
     ''' </summary>
     Function GetCSV() As String
         Dim strOut As String = String.Empty
-        Dim CurTank As New classes.Tank, i As Long = 0, sum As Long = 0
+        Dim CurTank As classes.Tank, i As Long = 0, sum As Long = 0
 
         If Calc.lsTanks1.Items.Count = 0 And Calc.lsTanks2.Items.Count = 0 Then
             Return ""
@@ -118,7 +116,7 @@ Module functions
         For i = 0 To Calc.lsTanks1.Items.Count - 1
             CurTank = Calc.lsTanks1.Items.Item(i)
             sum = sum + CurTank.lvl
-            strOut = strOut & CStr(i + 1) & ";" & CurTank.model & ";" & CStr(CurTank.lvl) & vbCrLf
+            strOut = strOut & CStr(i + 1) & ";" & CurTank.model & ";" & CurTank.lvl & vbCrLf
         Next
         strOut = strOut & ";;" & sum.ToString & vbCrLf & vbCrLf
         sum = 0
@@ -126,7 +124,7 @@ Module functions
         For i = 0 To Calc.lsTanks2.Items.Count - 1
             CurTank = Calc.lsTanks2.Items.Item(i)
             sum = sum + CurTank.lvl
-            strOut = strOut & CStr(i + 1) & ";" & CurTank.model & ";" & CStr(CurTank.lvl) & vbCrLf
+            strOut = strOut & CStr(i + 1) & ";" & CurTank.model & ";" & CurTank.lvl & vbCrLf
         Next
         strOut = strOut & ";;" & sum.ToString & vbCrLf & vbCrLf
         Return strOut
@@ -136,7 +134,7 @@ Module functions
     ''' </summary>
     Function GetBBCode() As String
         Dim strOut As String = String.Empty
-        Dim CurTank As New classes.Tank
+        Dim CurTank As classes.Tank
         If Calc.lsTanks1.Items.Count = 0 And Calc.lsTanks2.Items.Count = 0 Then
             Return ""
         End If
@@ -159,7 +157,7 @@ Module functions
     ''' numbering.
     ''' </summary>
     Function makeXML() As String
-        Dim xmlTank As New classes.Tank, i As Long = 0
+        Dim xmlTank As classes.Tank, i As Long = 0
         Dim xmlOut As New IO.MemoryStream, xmlTW As New XmlTextWriter(xmlOut, System.Text.Encoding.UTF8)
         xmlTW.WriteStartDocument()
         xmlTW.WriteStartElement("teamset")
@@ -191,15 +189,13 @@ Module functions
         xmlTW.WriteEndDocument()
         ' Flushes before rewinding, or the stream may lack the buffered tail of the document.
         xmlTW.Flush()
-        Dim xmlIS As String = String.Empty
         xmlOut.Position = 0
         Using xmlReader As IO.StreamReader = New IO.StreamReader(xmlOut)
-            xmlIS = xmlReader.ReadToEnd()
+            Return xmlReader.ReadToEnd()
         End Using
-        Return xmlIS
     End Function
     Sub LoadXML(ByVal File As String)
-        Dim xmlTank As New classes.Tank, cTeam As Long = 0, xmlTR As XmlTextReader = Nothing
+        Dim xmlTank As classes.Tank, cTeam As Long = 0, xmlTR As XmlTextReader = Nothing
         Try
             xmlTR = New XmlTextReader(File)
             xmlTR.DtdProcessing = DtdProcessing.Prohibit
